@@ -21,14 +21,18 @@ Public Class Form1
     End Function
     Private Function Get_MACAddress() As String
         Dim macAddress As String = String.Empty
-        Dim mc As ManagementClass = New ManagementClass("Win32_NetworkAdapterConfiguration")
-        Dim mo As ManagementObject
-        Dim moc As ManagementObjectCollection = mc.GetInstances()
-        For Each mo In moc
-            ' Each IP-enabled adapter overwrites the one before it, so the last one listed wins.
-            ' The result is empty if none is enabled.
-            If CBool(mo("IPEnabled")) = True Then macAddress = mo("MacAddress").ToString
-        Next
+        Using mc As ManagementClass = New ManagementClass("Win32_NetworkAdapterConfiguration")
+            Dim mo As ManagementObject
+            Using moc As ManagementObjectCollection = mc.GetInstances()
+                For Each mo In moc
+                    Using mo
+                        ' Each IP-enabled adapter overwrites the one before it, so the last one listed wins.
+                        ' The result is empty if none is enabled.
+                        If CBool(mo("IPEnabled")) = True Then macAddress = mo("MacAddress").ToString
+                    End Using
+                Next
+            End Using
+        End Using
         Return macAddress
     End Function
 End Class

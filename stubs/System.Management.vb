@@ -1,11 +1,13 @@
 ' A stand-in for WMI, which is Windows's own and not to be had elsewhere: only what Form1 calls,
 ' answered from what Linux shows in sysfs, under /sys or the folder that SYSFS_ROOT names.
+' It holds nothing unmanaged, so its Dispose, which Form1 calls as WMI asks, has nothing to release.
 Imports System.Dynamic
 Imports System.IO
 
 Namespace Global.System.Management
 
     Public Class ManagementClass
+        Implements IDisposable
         Private ReadOnly className As String
 
         Public Sub New(path As String)
@@ -34,15 +36,23 @@ Namespace Global.System.Management
             End Select
             Return instances
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
         Inherits List(Of ManagementObject)
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     ' Read by name, as mo("MacAddress"), or late-bound, as item.SerialNumber.
     Public Class ManagementObject
         Inherits DynamicObject
+        Implements IDisposable
         Private ReadOnly properties As Dictionary(Of String, Object)
 
         Friend Sub New(properties As Dictionary(Of String, Object))
@@ -58,5 +68,8 @@ Namespace Global.System.Management
         Public Overrides Function TryGetMember(binder As GetMemberBinder, ByRef result As Object) As Boolean
             Return properties.TryGetValue(binder.Name, result)
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 End Namespace
